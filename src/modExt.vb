@@ -1,6 +1,18 @@
 Imports Microsoft.Office.Interop
 Module modExt
 
+    ''' <summary>The typed row behind the current item of a BindingSource.</summary>
+    <Extension>
+    Public Function At(Of T As DataRow)(bs As BindingSource) As T
+        Return bs.At(Of T)(bs.Position)
+    End Function
+
+    ''' <summary>The typed row behind the item at index of a BindingSource.</summary>
+    <Extension>
+    Public Function At(Of T As DataRow)(bs As BindingSource, index As Integer) As T
+        Return DirectCast(DirectCast(bs(index), DataRowView).Row, T)
+    End Function
+
     Public Sub ExcelExport(theDGV As DataGridView)
         Dim oXL As Excel.Application
         Dim oWB As Excel.Workbook

@@ -307,7 +307,6 @@ Partial Class frmMain
         '
         Me.bsRangTipgeber.DataMember = "Tippgeber"
         Me.bsRangTipgeber.DataSource = Me.DsBuLiDB
-        Me.bsRangTipgeber.Sort = "PunkteSum DESC"
         '
         'DsBuLiDB
         '
@@ -442,7 +441,6 @@ Partial Class frmMain
         '
         Me.bsTipTG.DataMember = "Tippgeber"
         Me.bsTipTG.DataSource = Me.DsBuLiDB
-        Me.bsTipTG.Sort = "Vorname"
         '
         'gbTipSpieltag
         '
@@ -1002,7 +1000,6 @@ Partial Class frmMain
         '
         Me.bsRangTeam.DataMember = "Team"
         Me.bsRangTeam.DataSource = Me.DsBuLiDB
-        Me.bsRangTeam.Sort = "RangPunkte DESC"
         '
         'bsErgSpieltag
         '
@@ -1185,6 +1182,9 @@ Partial Class frmMain
         Me.mnuMain.PerformLayout()
         CType(Me.bsStammColSTB, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.bsErgBegegnungTip, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bsRangTipgeber.Sort = "PunkteSum DESC"
+        Me.bsTipTG.Sort = "Vorname"
+        Me.bsRangTeam.Sort = "RangPunkte DESC"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

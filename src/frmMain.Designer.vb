@@ -579,7 +579,6 @@ Partial Class frmMain
         '
         'bsTipTGT
         '
-        Me.bsTipTGT.DataMember = "FK_Tippgeber_Tip"
         Me.bsTipTGT.DataSource = Me.bsTipTG
         '
         'tpErgebnisse
@@ -981,7 +980,6 @@ Partial Class frmMain
         '
         'bsStammSTB
         '
-        Me.bsStammSTB.DataMember = "FK_Spieltag_Begegnung"
         Me.bsStammSTB.DataSource = Me.bsStammSpieltag
         '
         'pbBuLi
@@ -1088,7 +1086,6 @@ Partial Class frmMain
         '
         'bsErgBegegnungTip
         '
-        Me.bsErgBegegnungTip.DataSource = Me.bsErgBegegnung
         '
         'frmMain
         '
@@ -1185,6 +1182,8 @@ Partial Class frmMain
         Me.bsRangTipgeber.Sort = "PunkteSum DESC"
         Me.bsTipTG.Sort = "Vorname"
         Me.bsRangTeam.Sort = "RangPunkte DESC"
+        Me.bsTipTGT.DataMember = "FK_Tippgeber_Tip"
+        Me.bsStammSTB.DataMember = "FK_Spieltag_Begegnung"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

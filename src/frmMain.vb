@@ -34,7 +34,7 @@ Public Class frmMain
         If dgvRangTG.Rows.Count <> 0 Then
             ' The grid is sorted by PunkteSum DESC and its first column is Vorname, so this shows
             ' the leader's first name.
-            lblWinner.Text = dgvRangTG.FirstDisplayedCell.Value.ToString
+            lblWinner.Text = dgvRangTG.Rows(0).Cells(0).Value.ToString
         End If
 
     End Sub
@@ -159,7 +159,7 @@ Public Class frmMain
         If tpBuLi.SelectedTab.Name = "tpListen" Then
 
             If dgvRangTG.Rows.Count <> 0 Then
-                lblWinner.Text = dgvRangTG.FirstDisplayedCell.Value.ToString
+                lblWinner.Text = dgvRangTG.Rows(0).Cells(0).Value.ToString
             End If
 
         End If

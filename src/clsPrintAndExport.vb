@@ -20,36 +20,42 @@ Public Class clsPrintAndExport
     End Sub
 
     Private Sub doc_PrintPage(sender As Object, e As PrintPageEventArgs) Handles doc.PrintPage
+        ' Drawn in points, which Mono's printer graphics use whatever PageUnit says; the margins
+        ' come in hundredths of an inch.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim left = e.MarginBounds.Left * 0.72F, y = e.MarginBounds.Top * 0.72F
+        Dim bottom = e.MarginBounds.Bottom * 0.72F, lineHeight = theDGV.Font.GetHeight(e.Graphics)
+
         Dim cols = theDGV.Columns.Cast(Of DataGridViewColumn).
             Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
-        Dim lineHeight = theDGV.Font.GetHeight(e.Graphics)
-        Dim y As Single = e.MarginBounds.Top
+        Dim header = cols.Select(Function(c) c.HeaderText).ToArray()
+        Dim lines = theDGV.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).
+            Select(Function(r) cols.Select(Function(c) Convert.ToString(r.Cells(c.Index).FormattedValue)).ToArray()).ToList()
 
         Using bold As New Font(theDGV.Font, FontStyle.Bold)
-            PrintLine(e, cols.Select(Function(c) c.HeaderText), bold, y)
-        End Using
-        y += lineHeight
+            ' Each column as wide as its widest text, and a gap.
+            Dim widths = Enumerable.Range(0, cols.Count).Select(
+                Function(i) lines.Select(Function(l) e.Graphics.MeasureString(l(i), theDGV.Font).Width).
+                    Concat({e.Graphics.MeasureString(header(i), bold).Width}).Max() + 12).ToArray()
 
-        While nextRow < theDGV.Rows.Count
-            Dim row = theDGV.Rows(nextRow)
-            If Not row.IsNewRow Then
-                If y + lineHeight > e.MarginBounds.Bottom Then
+            PrintLine(e.Graphics, header, widths, bold, left, y)
+            y += lineHeight
+            While nextRow < lines.Count
+                If y + lineHeight > bottom Then
                     e.HasMorePages = True
                     Return
                 End If
-                PrintLine(e, cols.Select(Function(c) Convert.ToString(row.Cells(c.Index).FormattedValue)), theDGV.Font, y)
+                PrintLine(e.Graphics, lines(nextRow), widths, theDGV.Font, left, y)
                 y += lineHeight
-            End If
-            nextRow += 1
-        End While
+                nextRow += 1
+            End While
+        End Using
     End Sub
 
-    ''' <summary>Prints the texts side by side in equal columns across the page.</summary>
-    Private Sub PrintLine(e As PrintPageEventArgs, texts As IEnumerable(Of String), fnt As Font, y As Single)
-        Dim list = texts.ToList()
-        Dim width As Single = e.MarginBounds.Width / list.Count
-        For i = 0 To list.Count - 1
-            e.Graphics.DrawString(list(i), fnt, Brushes.Black, e.MarginBounds.Left + i * width, y)
+    Private Sub PrintLine(g As Graphics, texts As String(), widths As Single(), fnt As Font, x As Single, y As Single)
+        For i = 0 To texts.Length - 1
+            g.DrawString(texts(i), fnt, Brushes.Black, x, y)
+            x += widths(i)
         Next
     End Sub
 

@@ -1,0 +1,73 @@
+''' <summary>Opens frmMain as the program does, on an empty data file, with a small tip round.</summary>
+Module TestForm
+
+    Public ReadOnly DataFile As String = IO.Path.Combine(Application.StartupPath, "dsBuLiDB.xml")
+
+    Public Function Open() As frmMain
+        IO.File.Delete(DataFile)
+        Return Show()
+    End Function
+
+    Public Function Show() As frmMain
+        Dim frm As New frmMain
+        ' Mono's DataGridView answers a row added to an empty list by adding a row of its own in
+        ' its new-row line, so the tests fill the lists through the binding sources alone.
+        For Each dgv In {frm.dgvStammTipgeber, frm.dgvStammTeam, frm.dgvStammSpieltag, frm.dgvStammBegegnung}
+            dgv.AllowUserToAddRows = False
+        Next
+        frm.Show()
+        Return frm
+    End Function
+
+    ''' <summary>
+    ''' Four Tippgeber, teams A, B, C and matchdays 1 (ID -1) and 2 (ID -2), loaded from the data file
+    ''' as at the program's start; matchday 1 is current in Stammdaten.
+    ''' </summary>
+    Public Function OpenWithRound() As frmMain
+        Dim ds As New dsBuLiDB
+        For Each vorname In {"Anna", "Bernd", "Carla", "Dirk"}
+            ds.Tippgeber.AddTippgeberRow(vorname, "Muster")
+        Next
+        For Each name In {"A", "B", "C"}
+            ds.team.AddteamRow(name)
+        Next
+        ds.Spieltag.AddSpieltagRow(1)
+        ds.Spieltag.AddSpieltagRow(2)
+        ds.WriteXml(DataFile)
+        Return Show()
+    End Function
+
+    Public Function Team(frm As frmMain, name As String) As dsBuLiDB.teamRow
+        Return frm.DsBuLiDB.team.First(Function(t) t.Name = name)
+    End Function
+
+    ''' <summary>Adds a fixture through the Stammdaten grid's source, as a new grid row does.</summary>
+    Public Function AddFixture(frm As frmMain, heim As String, gast As String) As dsBuLiDB.BegegnungRow
+        Dim view = DirectCast(frm.bsStammSTB.AddNew(), DataRowView)
+        view("TeamHeimID") = Team(frm, heim).ID
+        view("TeamGastID") = Team(frm, gast).ID
+        view.EndEdit()
+        Return DirectCast(view.Row, dsBuLiDB.BegegnungRow)
+    End Function
+
+    ''' <summary>Enters a result through the Ergebnisse grid's source.</summary>
+    Public Sub EnterResult(frm As frmMain, fixture As dsBuLiDB.BegegnungRow, heim As Integer, gast As Integer)
+        Dim bs = frm.bsErgBegegnung
+        bs.Position = bs.Find("ID", fixture.ID)
+        Dim view = DirectCast(bs.Current, DataRowView)
+        view("ErgHeim") = heim
+        view("ErgGast") = gast
+        bs.EndEdit()
+    End Sub
+
+    Public Sub SetTip(frm As frmMain, vorname As String, fixture As dsBuLiDB.BegegnungRow, heim As Integer, gast As Integer)
+        Dim row = Tip(frm, vorname, fixture)
+        row.TorHeim = heim
+        row.TorGast = gast
+    End Sub
+
+    Public Function Tip(frm As frmMain, vorname As String, fixture As dsBuLiDB.BegegnungRow) As dsBuLiDB.TipRow
+        Return fixture.GetTipRows().First(Function(t) t.TippgeberRow.Vorname = vorname)
+    End Function
+
+End Module

@@ -77,10 +77,7 @@ Public Class FormTests
     <Fact>
     Public Sub Rangliste_OrderedByPoints_WinnerShownOnTab()
         Using frm = TestForm.OpenWithRound()
-            Dim fixture = TestForm.AddFixture(frm, "A", "B")
-            TestForm.SetTip(frm, "Carla", fixture, 1, 0)
-            TestForm.SetTip(frm, "Bernd", fixture, 2, 0)
-            TestForm.EnterResult(frm, fixture, 1, 0)
+            TestForm.Score(frm)
             frm.tpBuLi.SelectedTab = frm.tpStammdaten
 
             frm.tpBuLi.SelectedTab = frm.tpListen
@@ -95,9 +92,7 @@ Public Class FormTests
     <Fact>
     Public Sub Speichern_ThenFill_GivesTheSameRound_TheCellBeingTypedIncluded()
         Using frm = TestForm.OpenWithRound()
-            Dim fixture = TestForm.AddFixture(frm, "A", "B")
-            TestForm.SetTip(frm, "Carla", fixture, 1, 0)
-            TestForm.EnterResult(frm, fixture, 1, 0)
+            TestForm.Score(frm)
             frm.tpBuLi.SelectedTab = frm.tpStammdaten
             frm.dgvStammTeam.CurrentCell = frm.dgvStammTeam.Rows(2).Cells(0)
             frm.dgvStammTeam.BeginEdit(True)

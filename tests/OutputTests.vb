@@ -6,9 +6,7 @@ Public Class OutputTests
     Public Sub DruckeRangliste_PrintsThePlayersWithTheirPoints()
         Dim before = PdfFiles()
         Using frm = TestForm.OpenWithRound()
-            Dim fixture = TestForm.AddFixture(frm, "A", "B")
-            TestForm.SetTip(frm, "Carla", fixture, 1, 0)
-            TestForm.EnterResult(frm, fixture, 1, 0)
+            TestForm.Score(frm)
 
             frm.btnRangPrint.PerformClick()
         End Using
@@ -16,7 +14,7 @@ Public Class OutputTests
         Dim text = PdfText(before)
         Assert.Contains("Vorname", text)
         Assert.Matches(New Regex("Carla\s+2"), text)
-        Assert.Matches(New Regex("Anna\s+0"), text)
+        Assert.Matches(New Regex("Bernd\s+1"), text)
     End Sub
 
     <Fact>

@@ -37,6 +37,14 @@ Module TestForm
         Return Show()
     End Function
 
+    ''' <summary>Fixture A : B with result 1:0: Carla tipped 1:0 (2 points), Bernd 2:0 (1 point).</summary>
+    Public Sub Score(frm As frmMain)
+        Dim fixture = AddFixture(frm, "A", "B")
+        SetTip(frm, "Carla", fixture, 1, 0)
+        SetTip(frm, "Bernd", fixture, 2, 0)
+        EnterResult(frm, fixture, 1, 0)
+    End Sub
+
     Public Function Team(frm As frmMain, name As String) As dsBuLiDB.teamRow
         Return frm.DsBuLiDB.team.First(Function(t) t.Name = name)
     End Function

@@ -11,14 +11,7 @@ Module FormX
     ''' <summary>Reads the data file into ds when there is one; its rows count as Unchanged.</summary>
     Public Sub Fill(ds As DataSet)
         If IO.File.Exists(DataFile(ds)) Then
-            ' Loaded in one go, so that the grids see one reset per table and not each new row.
-            For Each table As DataTable In ds.Tables
-                table.BeginLoadData()
-            Next
             ds.ReadXml(DataFile(ds))
-            For Each table As DataTable In ds.Tables
-                table.EndLoadData()
-            Next
             ds.AcceptChanges()
         End If
     End Sub

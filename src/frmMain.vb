@@ -17,7 +17,12 @@ Public Class frmMain
             sc.SplitterWidth = 8
         Next
 
+        ' Mono's grids answer rows loaded into an empty list with an empty new row of their own,
+        ' so the Stammdaten grids get their new-row line only once the data is loaded.
+        Dim stammGrids = {dgvStammTipgeber, dgvStammTeam, dgvStammSpieltag, dgvStammBegegnung}
+        Array.ForEach(stammGrids, Sub(dgv) dgv.AllowUserToAddRows = False)
         FormX.Fill(DsBuLiDB)
+        Array.ForEach(stammGrids, Sub(dgv) dgv.AllowUserToAddRows = True)
         wbBuLiTabelle.DocumentText = "<script type='text/javascript' src='http://www.fussballportal.de/c4u_tab_large.php?liga_id=10'></script>"
         wbBuLiTabelle.Refresh()
 

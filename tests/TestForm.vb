@@ -10,12 +10,12 @@ Module TestForm
 
     Public Function Show() As frmMain
         Dim frm As New frmMain
-        ' Mono's DataGridView answers a row added to an empty list by adding a row of its own in
-        ' its new-row line, so the tests fill the lists through the binding sources alone.
+        frm.Show()
+        ' Mono's DataGridView answers a row added to an empty list from outside with an empty row
+        ' of its own in its new-row line, so the tests add through the binding sources alone.
         For Each dgv In {frm.dgvStammTipgeber, frm.dgvStammTeam, frm.dgvStammSpieltag, frm.dgvStammBegegnung}
             dgv.AllowUserToAddRows = False
         Next
-        frm.Show()
         Return frm
     End Function
 

@@ -8,6 +8,8 @@ Public Class clsPrintAndExport
 
     Private ReadOnly theDGV As DataGridView
     Private WithEvents doc As New PrintDocument
+    Private header As String()
+    Private lines As List(Of String())
     Private nextRow As Integer
 
     Public Sub New(dgv As DataGridView)
@@ -15,6 +17,11 @@ Public Class clsPrintAndExport
     End Sub
 
     Public Sub Print()
+        Dim cols = theDGV.Columns.Cast(Of DataGridViewColumn).
+            Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+        header = cols.Select(Function(c) c.HeaderText).ToArray()
+        lines = theDGV.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).
+            Select(Function(r) cols.Select(Function(c) Convert.ToString(r.Cells(c.Index).FormattedValue)).ToArray()).ToList()
         nextRow = 0
         doc.Print()
     End Sub
@@ -26,15 +33,9 @@ Public Class clsPrintAndExport
         Dim left = e.MarginBounds.Left * 0.72F, y = e.MarginBounds.Top * 0.72F
         Dim bottom = e.MarginBounds.Bottom * 0.72F, lineHeight = theDGV.Font.GetHeight(e.Graphics)
 
-        Dim cols = theDGV.Columns.Cast(Of DataGridViewColumn).
-            Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
-        Dim header = cols.Select(Function(c) c.HeaderText).ToArray()
-        Dim lines = theDGV.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).
-            Select(Function(r) cols.Select(Function(c) Convert.ToString(r.Cells(c.Index).FormattedValue)).ToArray()).ToList()
-
         Using bold As New Font(theDGV.Font, FontStyle.Bold)
             ' Each column as wide as its widest text, and a gap.
-            Dim widths = Enumerable.Range(0, cols.Count).Select(
+            Dim widths = Enumerable.Range(0, header.Length).Select(
                 Function(i) lines.Select(Function(l) e.Graphics.MeasureString(l(i), theDGV.Font).Width).
                     Concat({e.Graphics.MeasureString(header(i), bold).Width}).Max() + 12).ToArray()
 

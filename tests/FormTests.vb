@@ -48,8 +48,8 @@ Public Class FormTests
 
             TestForm.EnterResult(frm, fixture, 2, 1)
 
-            Assert.Equal({2, 1, 0, 0}, {"Anna", "Bernd", "Carla", "Dirk"}.Select(Function(n) TestForm.Tip(frm, n, fixture).Punkte))
-            Assert.Equal(0, TestForm.Tip(frm, "Anna", other).Punkte)
+            Assert.Equal({2, 1, 0, 0}, {"Anna", "Bernd", "Carla", "Dirk"}.Select(Function(n) TestForm.Tip(n, fixture).Punkte))
+            Assert.Equal(0, TestForm.Tip("Anna", other).Punkte)
         End Using
     End Sub
 

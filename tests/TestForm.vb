@@ -69,12 +69,12 @@ Module TestForm
     End Sub
 
     Public Sub SetTip(frm As frmMain, vorname As String, fixture As dsBuLiDB.BegegnungRow, heim As Integer, gast As Integer)
-        Dim row = Tip(frm, vorname, fixture)
+        Dim row = Tip(vorname, fixture)
         row.TorHeim = heim
         row.TorGast = gast
     End Sub
 
-    Public Function Tip(frm As frmMain, vorname As String, fixture As dsBuLiDB.BegegnungRow) As dsBuLiDB.TipRow
+    Public Function Tip(vorname As String, fixture As dsBuLiDB.BegegnungRow) As dsBuLiDB.TipRow
         Return fixture.GetTipRows().First(Function(t) t.TippgeberRow.Vorname = vorname)
     End Function
 

@@ -178,6 +178,20 @@ Public Class frmMain
         End If
     End Sub
 
+    Private Sub dgvCombo_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) _
+        Handles dgvTipFilterTip.CellFormatting, dgvStammBegegnung.CellFormatting
+        ' A combo cell shows the DisplayMember of the row whose ValueMember is the cell's value.
+        Dim col = TryCast(DirectCast(sender, DataGridView).Columns(e.ColumnIndex), DataGridViewComboBoxColumn)
+        If col IsNot Nothing Then
+            Dim bs As BindingSource = col.DataSource
+            Dim index As Int32 = bs.Find(col.ValueMember, e.Value)
+            If index >= 0 Then
+                e.Value = DirectCast(bs(index), DataRowView)(col.DisplayMember)
+                e.FormattingApplied = True
+            End If
+        End If
+    End Sub
+
     Private Sub mnuUpdate_Click(sender As Object, e As EventArgs) Handles mnuUpdate.Click
 
         Dim mgr As UpdateManager    'Initialize the manager

@@ -64,6 +64,12 @@ Public Class FormTests
             frm.lvSpieltag.Items(2).Selected = True
             Assert.Equal(2, frm.bsTipTGT.Count)
             Assert.All(frm.bsTipTGT.Cast(Of DataRowView), Sub(v) Assert.Equal(-2, v("SpieltagID")))
+            frm.tpBuLi.SelectedTab = frm.tpTGTip
+            Assert.Equal({"B : C", "C : A"}, frm.dgvTipFilterTip.Rows.Cast(Of DataGridViewRow).
+                         Select(Function(r) r.Cells(frm.DataGridViewTextBoxColumn20.Index).FormattedValue).OrderBy(Function(t) t))
+            frm.tpBuLi.SelectedTab = frm.tpStammdaten
+            Assert.Equal({"C", "A"}, {frm.DataGridViewTextBoxColumn8, frm.DataGridViewTextBoxColumn9}.
+                         Select(Function(c) frm.dgvStammBegegnung.Rows(1).Cells(c.Index).FormattedValue))
             frm.lvSpieltag.Items(0).Selected = True
             Assert.Equal(3, frm.bsTipTGT.Count)
 

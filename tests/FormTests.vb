@@ -125,19 +125,10 @@ Public Class FormTests
             Dim written = IO.File.ReadAllText(TestForm.DataFile)
             TestForm.AddFixture(frm, "A", "B")
             TestForm.AddFixture(frm, "A", "B")
-            Dim shown As New List(Of String)
 
-            Using dismiss As New Timer With {.Interval = 200, .Enabled = True}
-                AddHandler dismiss.Tick, Sub()
-                                             For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot frm).ToList()
-                                                 shown.Add(box.Text)
-                                                 box.Close()
-                                             Next
-                                         End Sub
-                frm.Close()
-            End Using
+            Dim shown = TestForm.MessageBoxes(frm, AddressOf frm.Close)
 
-            Assert.Equal({"Auswahl Fehler"}, shown)
+            Assert.Equal({"Auswahl Fehler: Achtung, Behebe bitte erst den Fehler!"}, shown)
             Assert.True(frm.Visible)
             Assert.Equal(written, IO.File.ReadAllText(TestForm.DataFile))
         End Using
@@ -155,24 +146,7 @@ Public Class FormTests
     <Fact>
     Public Sub Update_SaysTheServerCannotBeReached()
         Using frm = TestForm.Open()
-            Dim shown As New List(Of String)
-
-            Using dismiss As New Timer With {.Interval = 200, .Enabled = True}
-                AddHandler dismiss.Tick, Sub()
-                                             For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot frm).ToList()
-                                                 ' Mono's message box keeps its text in this field and draws it itself.
-                                                 shown.Add(box.Text & ": " & CStr(box.GetType().GetField("msgbox_text",
-                                                     Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
-                                                 box.Close()
-                                             Next
-                                         End Sub
-                frm.mnuUpdate.PerformClick()
-                Dim timeLimit = Date.Now.AddSeconds(60)
-                While shown.Count = 0 AndAlso Date.Now < timeLimit
-                    Application.DoEvents()
-                    Threading.Thread.Sleep(20)
-                End While
-            End Using
+            Dim shown = TestForm.MessageBoxes(frm, AddressOf frm.mnuUpdate.PerformClick)
 
             Assert.StartsWith("Update: ", Assert.Single(shown))
             Assert.Contains("Der Update-Server ist nicht erreichbar", shown(0))

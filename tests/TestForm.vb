@@ -78,4 +78,29 @@ Module TestForm
         Return fixture.GetTipRows().First(Function(t) t.TippgeberRow.Vorname = vorname)
     End Function
 
+    ''' <summary>
+    ''' Does act while a timer closes every other form that comes up, waiting up to a minute for one
+    ''' (an answer from a background task); gives "title: text" of each box it closed.
+    ''' </summary>
+    Public Function MessageBoxes(frm As frmMain, act As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Using dismiss As New Timer With {.Interval = 200, .Enabled = True}
+            AddHandler dismiss.Tick, Sub()
+                                         For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot frm).ToList()
+                                             ' Mono's message box keeps its text in this field and draws it itself.
+                                             shown.Add(box.Text & ": " & CStr(box.GetType().GetField("msgbox_text",
+                                                 Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+                                             box.Close()
+                                         Next
+                                     End Sub
+            act()
+            Dim timeLimit = Date.Now.AddSeconds(60)
+            While shown.Count = 0 AndAlso Date.Now < timeLimit
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            End While
+        End Using
+        Return shown
+    End Function
+
 End Module

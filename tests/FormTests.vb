@@ -33,6 +33,10 @@ Public Class FormTests
             Dim swapped = TestForm.AddFixture(frm, "B", "A")
             Assert.False(swapped.HasErrors)
             Assert.Equal(4, swapped.GetTipRows().Length)
+
+            frm.bsStammSTB.Position = frm.bsStammSTB.Find("ID", fixture.ID)
+            frm.bsStammSTB.RemoveCurrent()
+            Assert.Equal(4, TestForm.AddFixture(frm, "C", "A").GetTipRows().Length)
         End Using
     End Sub
 

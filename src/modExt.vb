@@ -28,8 +28,9 @@ Module modExt
             ' add table headers going cell by cell
             Dim i As Integer
             For i = 0 To .Columns.Count - 1
-                ' Excel cells are 1-based, hence i + 1.
-                oSheet.Cells(1, i + 1).Value = .Columns(.Columns(i).DisplayIndex).HeaderText
+                ' Each column goes to the sheet column of its display position; Excel cells are
+                ' 1-based, hence + 1.
+                oSheet.Cells(1, .Columns(i).DisplayIndex + 1).Value = .Columns(i).HeaderText
                 oSheet.Cells(1, i + 1).Font.Bold = True
             Next
             ' add all rows
@@ -41,7 +42,7 @@ Module modExt
                 For j = 0 To .Columns.Count - 1
                     ' Data starts at sheet row 2, below the headers; Convert.ToString writes empty
                     ' text for Nothing or DBNull.
-                    oSheet.Cells(i + 2, j + 1).Value() = Convert.ToString(.Rows(i).Cells(.Columns(j).DisplayIndex).Value)
+                    oSheet.Cells(i + 2, .Columns(j).DisplayIndex + 1).Value() = Convert.ToString(.Rows(i).Cells(j).Value)
                 Next
             Next
         End With

@@ -64,31 +64,31 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub bsErgSTB_ListChanged(sender As Object, e As ListChangedEventArgs) _
+    Private Sub bsErgBegegnung_ListChanged(sender As Object, e As ListChangedEventArgs) _
         Handles bsErgBegegnung.ListChanged
 
         If e.ListChangedType = ListChangedType.ItemChanged Then
 
-            Dim strow As dsBuLiDB.BegegnungRow = bsErgBegegnung.At(Of dsBuLiDB.BegegnungRow)()
+            Dim stbrow As dsBuLiDB.BegegnungRow = bsErgBegegnung.At(Of dsBuLiDB.BegegnungRow)()
 
             ' A changed result rescores every tip on that fixture.
-            For Each row In strow.GetTipRows()
-                row.Punkte = PunkteRechnen(row.TorHeim, row.TorGast, strow.ErgHeim, strow.ErgGast)
+            For Each row In stbrow.GetTipRows()
+                row.Punkte = PunkteRechnen(row.TorHeim, row.TorGast, stbrow.ErgHeim, stbrow.ErgGast)
             Next
 
         End If
     End Sub
 
-    Private Sub bsTip_ListChanged(sender As Object, e As ListChangedEventArgs) _
+    Private Sub bsTipTGT_ListChanged(sender As Object, e As ListChangedEventArgs) _
         Handles bsTipTGT.ListChanged
 
         If e.ListChangedType = ListChangedType.ItemChanged Then
 
-            Dim bsTip As dsBuLiDB.TipRow = bsTipTGT.At(Of dsBuLiDB.TipRow)()
+            Dim tiprow As dsBuLiDB.TipRow = bsTipTGT.At(Of dsBuLiDB.TipRow)()
             ' A tip that is not yet in the table is linked to the current fixture of bsTipColTB.
-            If bsTip.RowState = DataRowState.Detached Then
-                Dim bsSTB As dsBuLiDB.BegegnungRow = bsTipColTB.At(Of dsBuLiDB.BegegnungRow)()
-                bsTip.BegegnungRow = bsSTB
+            If tiprow.RowState = DataRowState.Detached Then
+                Dim stbrow As dsBuLiDB.BegegnungRow = bsTipColTB.At(Of dsBuLiDB.BegegnungRow)()
+                tiprow.BegegnungRow = stbrow
             End If
 
         End If

@@ -87,8 +87,7 @@ Public Class frmMain
             Dim tiprow As dsBuLiDB.TipRow = bsTipTGT.At(Of dsBuLiDB.TipRow)()
             ' A tip that is not yet in the table is linked to the current fixture of bsTipColTB.
             If tiprow.RowState = DataRowState.Detached Then
-                Dim stbrow As dsBuLiDB.BegegnungRow = bsTipColTB.At(Of dsBuLiDB.BegegnungRow)()
-                tiprow.BegegnungRow = stbrow
+                tiprow.BegegnungRow = bsTipColTB.At(Of dsBuLiDB.BegegnungRow)()
             End If
 
         End If
@@ -152,10 +151,7 @@ Public Class frmMain
         If TipHeim < 0 Then Return 0
         If TipHeim = ErgHeim AndAlso TipGast = ErgGast Then Return 2
 
-        Dim s As Int32 = Math.Sign(TipHeim - TipGast)
-        Dim e As Int32 = Math.Sign(ErgHeim - ErgGast)
-
-        If s = e Then Return 1
+        If Math.Sign(TipHeim - TipGast) = Math.Sign(ErgHeim - ErgGast) Then Return 1
 
         Return 0
     End Function
